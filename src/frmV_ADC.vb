@@ -23,7 +23,7 @@ Public Class frmV_ADC
 
         ' The box is reset before CDec runs, so the conversion parses the default instead of
         ' failing.
-        If IsNumeric(txtVref1.Text) = False Then
+        If IsNumeric(txtVref1.Text) = False OrElse CDec(txtVref1.Text) = 0 Then
             txtVref1.Text = "5.00"
             MessageBox.Show("Please Enter a Valid Number for VREF+ Value", "Entry Error")
             txtVref1.Select()

@@ -74,6 +74,10 @@ Public Class FormTests
         f.txtAD1.Text = "6"
         Assert.Equal(1, ErrorsShownBy(AddressOf f.btnCalc1.PerformClick))
         Assert.Equal({"0", " 0", " 0", " 0"}, Results(f.txtAD1, f.txt8b1, f.txt10b1, f.txt12b1))
+        ' A zero VREF+ would make the step size zero.
+        f.txtVref1.Text = "0"
+        Assert.Equal(1, ErrorsShownBy(AddressOf f.btnCalc1.PerformClick))
+        Assert.Equal({"5.00", " 0"}, Results(f.txtVref1, f.txt8b1))
     End Sub
 
     <Fact>
