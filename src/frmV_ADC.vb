@@ -28,7 +28,7 @@ Public Class frmV_ADC
             MessageBox.Show("Please Enter a Valid Number for VREF+ Value", "Entry Error")
             txtVref1.Select()
         End If
-        Dim VirtualV As Decimal = CDec(txtVref1.Text)
+        Dim Vref As Decimal = CDec(txtVref1.Text)
         If IsNumeric(txtAD1.Text) = False Then
             txtAD1.Text = "0"
             MessageBox.Show("Please Enter a Valid Number for ADC Value", "Entry Error")
@@ -37,7 +37,7 @@ Public Class frmV_ADC
         Dim ADC_Value As Decimal = CDec(txtAD1.Text)
 
         ' The lines below re-read txtAD1, so after this reset every count comes out zero.
-        If ADC_Value > VirtualV Then
+        If ADC_Value > Vref Then
             txtAD1.Text = "0"
             MessageBox.Show("Volts Cannot Exceed VREF+", "Entry Error")
             txtAD1.Select()
